@@ -1,5 +1,5 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Class Form5
+Partial Class Anteprima
     Inherits System.Windows.Forms.Form
 
     'Form esegue l'override del metodo Dispose per pulire l'elenco dei componenti.
@@ -34,13 +34,13 @@ Partial Class Form5
         Me.WebBrowser1.Size = New System.Drawing.Size(284, 262)
         Me.WebBrowser1.TabIndex = 0
         '
-        'Form5
+        'Anteprima
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(284, 262)
         Me.Controls.Add(Me.WebBrowser1)
-        Me.Name = "Form5"
+        Me.Name = "Anteprima"
         Me.Text = "Anteprima"
         Me.ResumeLayout(False)
 

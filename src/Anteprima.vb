@@ -1,6 +1,6 @@
 ''' <summary>
 ''' The browser fills the window, and this class never sets its content.
 ''' </summary>
-Public Class Form5
+Public Class Anteprima
 
 End Class

@@ -1,0 +1,32 @@
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Starts the main window as the program does: the update-site stand-in serves the given version,
+''' http_proxy points the program's request at it, and Form1's default instance is shown anew.
+''' </summary>
+Public Module Programma
+
+    Private cartella As String
+
+    Public Function Avvia(ByVal versione As String) As Form1
+        If cartella Is Nothing Then
+            cartella = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+            Directory.CreateDirectory(cartella)
+            Dim libera As New TcpListener(IPAddress.Loopback, 0)
+            libera.Start()
+            Dim porta As Integer = CType(libera.LocalEndpoint, IPEndPoint).Port
+            libera.Stop()
+            Dim sito As New SitoSviluppatore.SitoSviluppatore(porta, cartella)
+            Environment.SetEnvironmentVariable("http_proxy", "http://127.0.0.1:" & porta)
+            ' Each start leaves its update request's response open, as the program runs only once.
+            ServicePointManager.DefaultConnectionLimit = Integer.MaxValue
+        End If
+        File.WriteAllText(Path.Combine(cartella, "aggiornamento.txt"), versione & vbLf)
+        Global.EasyHtml.My.MyProject.Forms.Form1 = Nothing
+        Global.EasyHtml.My.MyProject.Forms.Form2 = Nothing
+        Global.EasyHtml.My.MyProject.Forms.Anteprima = Nothing
+        Dim principale As Form1 = Global.EasyHtml.My.MyProject.Forms.Form1
+        principale.Show()
+        Return principale
+    End Function
+End Module
