@@ -1,11 +1,5 @@
 Public Class FileTests
 
-    Private Function cartellaNuova() As String
-        Dim cartella As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
-        Directory.CreateDirectory(cartella)
-        Return cartella
-    End Function
-
     <Fact>
     Public Sub NuovoSvuotaEditor()
         Using risposte As New Risposte()
@@ -21,7 +15,7 @@ Public Class FileTests
 
     <Fact>
     Public Sub ApriCaricaIlFileIntero()
-        Dim pagina As String = Path.Combine(cartellaNuova(), "pagina.html")
+        Dim pagina As String = Path.Combine(CartellaNuova(), "pagina.html")
         Dim contenuto As String = "<html>" & vbCrLf & "<body>" & vbCrLf & "<p>ciao</p>" & vbCrLf & "</body>" & vbCrLf & "</html>" & vbCrLf
         File.WriteAllText(pagina, contenuto)
         Using risposte As New Risposte(pagina, Nothing)
@@ -36,7 +30,7 @@ Public Class FileTests
 
     <Fact>
     Public Sub SalvaScriveEditorNelFile()
-        Dim cartella As String = cartellaNuova()
+        Dim cartella As String = CartellaNuova()
         Dim pagina As String = Path.Combine(cartella, "salvata.html")
         Using risposte As New Risposte(Nothing, pagina)
             Dim principale As Form1 = Avvia("1")

@@ -8,10 +8,15 @@ Public Module Programma
 
     Private cartella As String
 
+    Public Function CartellaNuova() As String
+        Dim nuova As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+        Directory.CreateDirectory(nuova)
+        Return nuova
+    End Function
+
     Public Function Avvia(ByVal versione As String) As Form1
         If cartella Is Nothing Then
-            cartella = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
-            Directory.CreateDirectory(cartella)
+            cartella = CartellaNuova()
             Dim libera As New TcpListener(IPAddress.Loopback, 0)
             libera.Start()
             Dim porta As Integer = CType(libera.LocalEndpoint, IPEndPoint).Port
