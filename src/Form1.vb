@@ -49,37 +49,44 @@ Public Class Form1
  vbCrLf
         RichTextBox2.SelectAll()
         RichTextBox2.SelectionColor = Color.Red
-        RichTextBox2.Text &= "Clicca sul pulsante qui sotto per consultare una guida di base al linguaggio html" + vbCrLf
+        RichTextBox2.AppendText("Clicca sul pulsante qui sotto per consultare una guida di base al linguaggio html" + vbCrLf)
 
         MsgBox("Ora il programma cercherà gli aggiornamenti per questo programma. Attendete qualche istante e non cliccate nulla")
 
 
         ' IsAvailable only reports that some network connection is up; it does not test whether
-        ' the server answers. GetResponse can still throw.
+        ' the server answers. GetResponse can still throw, and so can a reply that is no number.
         If My.Computer.Network.IsAvailable = True Then
 
 
             Dim MyWebReq As System.Net.HttpWebRequest
-            Dim MyWebRes As System.Net.HttpWebResponse
+            Dim MyWebRes As System.Net.HttpWebResponse = Nothing
 
             MyWebReq = System.Net.WebRequest.Create("http://sitosviluppatore.example/aggiornamento.txt")
-            MyWebRes = MyWebReq.GetResponse
-            Dim MyReader As New IO.StreamReader(MyWebRes.GetResponseStream)
-            ' The version number of this build. An update is offered only when the server's first
-            ' line is a larger integer. For example, a reply of "2" is greater than 1, so Button3
-            ' appears; a reply of "1" shows "Nessun aggiornamento".
-            Dim verattuale As Integer = 1
-            Dim verricevuta As Integer
-            ' The first line of the reply is converted implicitly from String to Integer. An empty
-            ' reply (Nothing) becomes 0, and non-numeric text throws InvalidCastException.
-            verricevuta = MyReader.ReadLine
-            If verricevuta > verattuale Then
-                MsgBox("E' disponibile un nuovo aggiornamento")
-                Button3.Visible = True
+            Try
+                MyWebRes = MyWebReq.GetResponse
+                Dim MyReader As New IO.StreamReader(MyWebRes.GetResponseStream)
+                ' The version number of this build. An update is offered only when the server's first
+                ' line is a larger integer. For example, a reply of "2" is greater than 1, so Button3
+                ' appears; a reply of "1" shows "Nessun aggiornamento".
+                Dim verattuale As Integer = 1
+                Dim verricevuta As Integer
+                ' The first line of the reply is converted implicitly from String to Integer. An empty
+                ' reply (Nothing) becomes 0, and non-numeric text throws InvalidCastException.
+                verricevuta = MyReader.ReadLine
+                If verricevuta > verattuale Then
+                    MsgBox("E' disponibile un nuovo aggiornamento")
+                    Button3.Visible = True
 
-            Else
-                MsgBox("Nessun aggiornamento")
-            End If
+                Else
+                    MsgBox("Nessun aggiornamento")
+                End If
+            Catch ex As Exception
+                MsgBox("Impossibile verificare gli aggiornamenti. Riprova al prossimo avvio del programma")
+            Finally
+                ' Closing the response closes its stream and frees the connection.
+                If MyWebRes IsNot Nothing Then MyWebRes.Close()
+            End Try
 
 
         End If
@@ -128,7 +135,7 @@ Public Class Form1
         RichTextBox2.Text &= "</div>" + vbCrLf
         RichTextBox2.SelectAll()
         RichTextBox2.SelectionColor = Color.Red
-        RichTextBox2.Text &= "Clicca sul pulsante qui sotto per consultare una guida di base al linguaggio html" + vbCrLf
+        RichTextBox2.AppendText("Clicca sul pulsante qui sotto per consultare una guida di base al linguaggio html" + vbCrLf)
 
 
 
@@ -212,7 +219,7 @@ Public Class Form1
         RichTextBox2.Text &= "Per creare una nuova cella si usa il marcatore <td>" + vbCrLf
         RichTextBox2.SelectAll()
         RichTextBox2.SelectionColor = Color.Red
-        RichTextBox2.Text &= "Clicca sul pulsante qui sotto per consultare una guida di base al linguaggio html" + vbCrLf
+        RichTextBox2.AppendText("Clicca sul pulsante qui sotto per consultare una guida di base al linguaggio html" + vbCrLf)
 
 
     End Sub
@@ -225,7 +232,7 @@ Public Class Form1
     Sub inserisciimmagine()
         RichTextBox1.Text &= "<img src='inserisci il percorso della tua immagine' />" + vbCrLf
         RichTextBox2.Text = "Spiegazione Immagine" + vbCrLf
-        RichTextBox2.Text &= "Una tabella in html si costruisce con il marcatore <img>" + vbCrLf
+        RichTextBox2.Text &= "Un'immagine in html si inserisce con il marcatore <img>" + vbCrLf
         RichTextBox2.Text &= "Il percorso dell'immagine lo mettiamo tramite tramite 'src'" + vbCrLf
         RichTextBox2.Text &= "Per modificare le dimensioni di un'immagine utilizziamo gli attributi" + vbCrLf
         RichTextBox2.Text &= "'width'(larghezza in italiano), 'heigth'(altezza in italiano)" + vbCrLf
@@ -236,7 +243,7 @@ Public Class Form1
         TabControl1.Show()
         TabPage1.Text = "Indirizzo"
         TabPage2.Text = "Dimensioni e allineamento"
-        RichTextBox2.Text &= "Clicca sul pulsante qui sotto per consultare una guida di base al linguaggio html" + vbCrLf
+        RichTextBox2.AppendText("Clicca sul pulsante qui sotto per consultare una guida di base al linguaggio html" + vbCrLf)
 
 
     End Sub
@@ -256,7 +263,7 @@ Public Class Form1
         RichTextBox2.Text &= "'width'(larghezza in italiano), 'heigth'(altezza in italiano)" + vbCrLf
         RichTextBox2.Select(0, 20)
         RichTextBox2.SelectionColor = Color.Red
-        RichTextBox2.Text &= "Clicca sul pulsante qui sotto per consultare una guida di base al linguaggio html" + vbCrLf
+        RichTextBox2.AppendText("Clicca sul pulsante qui sotto per consultare una guida di base al linguaggio html" + vbCrLf)
 
     End Sub
 
@@ -301,6 +308,8 @@ Public Class Form1
     ''' </summary>
     Sub coloraistruzioni()
         Dim y As Integer = -1
+        Dim cursore As Integer = RichTextBox1.SelectionStart
+        Dim lunghezza As Integer = RichTextBox1.SelectionLength
         ' Every pass reads Text once per Mid call for each branch tried, so the cost grows with
         ' text length times the number of tags. It runs on every key press.
         For x As Integer = 1 To RichTextBox1.Text.Length
@@ -436,9 +445,9 @@ Public Class Form1
 
         Next
 
-        ' Selecting zero-width at the end leaves the caret at the end of the text and makes the
-        ' next typed characters blue.
-        RichTextBox1.Select(RichTextBox1.Text.Length, 1)
+        ' Selecting again what the user had selected puts the caret back and makes the next typed
+        ' characters blue.
+        RichTextBox1.Select(cursore, lunghezza)
         RichTextBox1.SelectionColor = Color.Blue
     End Sub
 
@@ -519,7 +528,8 @@ Public Class Form1
         ' The path and alternative text go between single quotes exactly as typed. A quote inside
         ' them ends the attribute early.
         RichTextBox1.Text &= "<img src='" + TextBox1.Text + "' alt='" + TextBox4.Text + "'"
-        If RadioButton1.Checked = True Then
+        ' With neither size chosen, the image keeps its original size.
+        If RadioButton2.Checked = False Then
             RichTextBox1.Text &= " />" + vbCrLf
         ElseIf RadioButton2.Checked = True Then
             ' Width and height are copied as typed, with no numeric check.
@@ -701,6 +711,7 @@ Public Class Form1
 
             input8 = InputBox("Ne vuoi inserire un'altra?")
             If input8 = "SI" Then
+                input5 = input8
                 inseriscietichetta()
                 elementi += 1
             ElseIf input8 = "NO" And elementitot2 <> 4 Then
@@ -778,7 +789,7 @@ Public Class Form1
                 elementi += 1
 
                 acapochiudiform()
-            ElseIf input16 = "NO" And elementitot2 <> 4 Then
+            ElseIf input16 = "NO" Then
                 acapochiudiform()
 
                 Exit Sub

@@ -11,11 +11,14 @@ Public Class AvvioTests
         End Using
     End Sub
 
-    <Fact>
-    Public Sub StessaVersioneNessunAggiornamento()
+    <Theory>
+    <InlineData("1", "Nessun aggiornamento")>
+    <InlineData("prossima", "Impossibile verificare gli aggiornamenti. Riprova al prossimo avvio del programma")>
+    Public Sub StessaVersioneOCattivaRispostaNessunAggiornamento(ByVal versione As String, ByVal messaggio As String)
         Using risposte As New Risposte()
-            Dim principale As Form1 = Avvia("1")
-            Assert.Equal("Nessun aggiornamento", risposte.Dette.Last())
+            Dim principale As Form1 = Avvia(versione)
+            Assert.Equal(messaggio, risposte.Dette.Last())
+            Assert.True(principale.Visible)
             Assert.False(principale.Button3.Visible)
         End Using
     End Sub

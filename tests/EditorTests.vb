@@ -26,10 +26,14 @@ Public Class EditorTests
             editor.Text = "<html><span>testo"
             Dim finestra As MethodInfo = GetType(RichTextBox).GetMethod("WndProc", BindingFlags.NonPublic Or BindingFlags.Instance)
             ' Key presses as the window receives them: WM_KEYDOWN, then WM_CHAR with the typed letter.
-            For Each lettera As Char In "xy"
-                finestra.Invoke(editor, {Message.Create(editor.Handle, &H100, New IntPtr(AscW(Char.ToUpper(lettera))), IntPtr.Zero)})
-                finestra.Invoke(editor, {Message.Create(editor.Handle, &H102, New IntPtr(AscW(lettera)), IntPtr.Zero)})
-            Next
+            Dim premi = Sub(lettere As String)
+                            For Each lettera As Char In lettere
+                                finestra.Invoke(editor, {Message.Create(editor.Handle, &H100, New IntPtr(AscW(Char.ToUpper(lettera))), IntPtr.Zero)})
+                                finestra.Invoke(editor, {Message.Create(editor.Handle, &H102, New IntPtr(AscW(lettera)), IntPtr.Zero)})
+                            Next
+                        End Sub
+            editor.Select(editor.Text.Length, 0)
+            premi("xy")
             Assert.Equal("<html><span>testoxy", editor.Text)
             editor.Select(editor.Text.Length - 1, 1)
             Assert.Equal(Color.Blue, editor.SelectionColor)
@@ -37,6 +41,12 @@ Public Class EditorTests
             Assert.Equal(Color.Red, editor.SelectionColor)
             editor.Select(6, 6)
             Assert.Equal(editor.ForeColor, editor.SelectionColor)
+            ' With the caret inside the text, or a selection, the typed letters go there.
+            editor.Select(6, 0)
+            premi("ab")
+            editor.Select(8, 6)
+            premi("c")
+            Assert.Equal("<html>abctestoxy", editor.Text)
         End Using
     End Sub
 End Class

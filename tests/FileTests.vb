@@ -41,4 +41,20 @@ Public Class FileTests
             Assert.Equal(principale.RichTextBox1.Text, File.ReadAllText(pagina))
         End Using
     End Sub
+
+    <Fact>
+    Public Sub SalvaConCartellaENomeScriveLaPagina()
+        Dim cartella As String = CartellaNuova()
+        Using risposte As New Risposte()
+            Dim principale As Form1 = Avvia("1")
+            principale.RichTextBox1.Text = "<p>ciao</p>"
+            Dim salvataggio As New Form3()
+            salvataggio.Show()
+            salvataggio.TextBox1.Text = cartella
+            salvataggio.TextBox2.Text = "pagina.html"
+            salvataggio.Button1.PerformClick()
+            salvataggio.Close()
+            Assert.Equal("<p>ciao</p>" & Environment.NewLine, File.ReadAllText(Path.Combine(cartella, "pagina.html")))
+        End Using
+    End Sub
 End Class

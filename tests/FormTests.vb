@@ -21,6 +21,16 @@ Public Class FormTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub NoAiRadioChiudeIlForm()
+        Using risposte As New Risposte("a", "b", "c", "SI", "NO", "NO", "NO", "NO", "NO")
+            Dim principale As Form1 = Avvia("1")
+            principale.Button18.PerformClick()
+            Assert.Equal("<form action='a' method='b' name='c' >" & vbCrLf & vbCrLf & vbCrLf & vbCrLf & vbCrLf & "</form>" & vbCrLf, principale.RichTextBox1.Text)
+            Assert.Equal("Vuoi dei radio", risposte.Dette.Last())
+        End Using
+    End Sub
+
     <Theory>
     <InlineData("NO", "<form action='a' method='b' name='c' >" & vbCrLf & vbCrLf & vbCrLf & vbCrLf & vbCrLf & "</form>" & vbCrLf)>
     <InlineData("si", "<form action='a' method='b' name='c' >" & vbCrLf)>

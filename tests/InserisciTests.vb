@@ -23,9 +23,10 @@ Public Class InserisciTests
     End Sub
 
     <Theory>
-    <InlineData(False, "<img src='foto.png' alt='Una foto' />")>
-    <InlineData(True, "<img src='foto.png' alt='Una foto' width='40' height='30' />")>
-    Public Sub GeneraCodiceScriveImmagine(ByVal personalizzate As Boolean, ByVal tag As String)
+    <InlineData(0, "<img src='foto.png' alt='Una foto' />")>
+    <InlineData(1, "<img src='foto.png' alt='Una foto' />")>
+    <InlineData(2, "<img src='foto.png' alt='Una foto' width='40' height='30' />")>
+    Public Sub GeneraCodiceScriveImmagine(ByVal dimensioni As Integer, ByVal tag As String)
         Using risposte As New Risposte()
             Dim principale As Form1 = Avvia("1")
             principale.Button15.PerformClick()
@@ -35,12 +36,12 @@ Public Class InserisciTests
             principale.TextBox1.Text = "foto.png"
             principale.TextBox4.Text = "Una foto"
             principale.TabControl1.SelectedTab = principale.TabPage2
-            If personalizzate Then
+            If dimensioni = 2 Then
                 principale.RadioButton2.Checked = True
                 Assert.True(principale.TextBox5.Visible)
                 principale.TextBox5.Text = "40"
                 principale.TextBox6.Text = "30"
-            Else
+            ElseIf dimensioni = 1 Then
                 principale.RadioButton1.Checked = True
             End If
             principale.Button5.PerformClick()

@@ -23,8 +23,6 @@ Public Module Programma
             libera.Stop()
             Dim sito As New SitoSviluppatore.SitoSviluppatore(porta, cartella)
             Environment.SetEnvironmentVariable("http_proxy", "http://127.0.0.1:" & porta)
-            ' Each start leaves its update request's response open, as the program runs only once.
-            ServicePointManager.DefaultConnectionLimit = Integer.MaxValue
         End If
         File.WriteAllText(Path.Combine(cartella, "aggiornamento.txt"), versione & vbLf)
         Global.EasyHtml.My.MyProject.Forms.Form1 = Nothing
