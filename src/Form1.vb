@@ -531,7 +531,7 @@ Public Class Form1
         ' With neither size chosen, the image keeps its original size.
         If RadioButton2.Checked = False Then
             RichTextBox1.Text &= " />" + vbCrLf
-        ElseIf RadioButton2.Checked = True Then
+        Else
             ' Width and height are copied as typed, with no numeric check.
             RichTextBox1.Text &= " width='" + TextBox5.Text + "' height='" + TextBox6.Text + "' />" + vbCrLf
 
