@@ -479,11 +479,7 @@ Public Class Form1
         System.Diagnostics.Process.Start("http://www.sitosviluppatore.example/easyhtmlvb.php")
     End Sub
 
-    ''' <summary>
-    ''' Despite its name, this handles Button10, the preview button. Button4 is handled by
-    ''' Button4_Click_1.
-    ''' </summary>
-    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button10.Click
+    Private Sub Button10_Click(sender As Object, e As EventArgs) Handles Button10.Click
         MsgBox("Sto per aprire la finestra Anteprima, dove puoi vedere in diretta il risultato del tuo codice. Non chiuderla")
 
         Anteprima.Show()
@@ -604,7 +600,7 @@ Public Class Form1
         salva()
     End Sub
 
-    Private Sub Button4_Click_1(sender As Object, e As EventArgs) Handles Button4.Click
+    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
         inseriscitesto()
 
         ' Returns the caret to the editor after the button took focus.
