@@ -6,7 +6,7 @@ Public Class Form3
         ' existing file is overwritten, and a missing folder throws.
         Dim writer As StreamWriter = File.CreateText(Path.Combine(TextBox1.Text, TextBox2.Text))
 
-        writer.WriteLine((Form1.RichTextBox1.Text))
+        writer.WriteLine(Form1.RichTextBox1.Text)
 
         writer.Flush()
         ' Close releases the file so other programs can open it.
