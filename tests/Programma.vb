@@ -23,6 +23,9 @@ Public Module Programma
             libera.Stop()
             Dim sito As New SitoSviluppatore.SitoSviluppatore(porta, cartella)
             Environment.SetEnvironmentVariable("http_proxy", "http://127.0.0.1:" & porta)
+            ' Mono's file dialogs reopen the folder they last used, or the Desktop folder when that one
+            ' is gone, and refuse every name while their folder does not exist.
+            Directory.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.Desktop))
         End If
         File.WriteAllText(Path.Combine(cartella, "aggiornamento.txt"), versione & vbLf)
         Global.EasyHtml.My.MyProject.Forms.Form1 = Nothing
